@@ -1,0 +1,2 @@
+Public Class frmControls
+End Class
