@@ -141,6 +141,10 @@ Public Class Form1Tests
                     Assert.Equal({"0", "0", "0"}, {game.lblP1Score.Text, game.lblP2Score.Text, game.txtTimePlayed.Text})
                     Assert.Equal({New Point(190, 141), New Point(0, 116), New Point(387, 116)}, {game.Ball.Location, game.Pad1.Location, game.Pad2.Location})
                     Assert.False(game.Timer1.Enabled Or game.Timer2.Enabled)
+                    game.lblP2Score.Text = "5"
+                    AnswerModal(Sub() Tick(game.Timer2))
+                    restart.PerformClick()
+                    Assert.True(game.Button1.Enabled) 'a won game can be started again
                 Next
             End Sub)
     End Sub

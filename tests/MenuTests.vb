@@ -14,6 +14,12 @@ Public Class MenuTests
     <Fact>
     Public Sub LoadGameReadsSaveSavBackAfterANewStart()
         Run(Sub()
+                IO.File.Delete(GameFile("Save.sav"))
+                MyProject.Forms.Form2.Show()
+                Assert.Equal("There is no saved game to load yet.", AnswerModal(Sub() ClickLink(MyProject.Forms.Form2.LinkLabel2)))
+                Assert.Empty(Application.OpenForms.OfType(Of Form1)())
+            End Sub)
+        Run(Sub()
                 Dim game = NewGame()
                 game.txtLimit.Text = "2"
                 game.Ball.Location = New Point(100, 50)
@@ -29,6 +35,13 @@ Public Class MenuTests
                 Dim game = MyProject.Forms.Form1
                 Assert.Equal({100, 50, 20, 30}, {game.Ball.Left, game.Ball.Top, game.Pad1.Top, game.Pad2.Top})
                 Assert.Equal({"1", "0", "2", "0", "Player1", "Bob"}, {game.lblP1Score.Text, game.lblP2Score.Text, game.txtLimit.Text, game.txtTimePlayed.Text, game.GroupBox4.Text, game.GroupBox5.Text})
+            End Sub)
+        Run(Sub()
+                Dim won = NewGame()
+                won.lblP1Score.Text = "5"
+                AnswerModal(Sub() Tick(won.Timer2))
+                ClickLink(MyProject.Forms.Form2.LinkLabel2)
+                Assert.True(won.Button1.Enabled) 'the loaded game can be started
             End Sub)
     End Sub
 
