@@ -23,7 +23,7 @@ Partial Class Form1
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.FOCKToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RestartToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Ball = New System.Windows.Forms.RadioButton()
         Me.Pad2 = New System.Windows.Forms.Button()
         Me.Pad1 = New System.Windows.Forms.Button()
@@ -46,16 +46,16 @@ Partial Class Form1
         Me.Button4 = New System.Windows.Forms.Button()
         Me.Button5 = New System.Windows.Forms.Button()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.FiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RestartToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PlayToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VSPlayerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VSCPUToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PlayersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NamePlayersToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ControlsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.SetScoreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -95,15 +95,15 @@ Partial Class Form1
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FOCKToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RestartToolStripMenuItem1})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(122, 26)
         '
-        'FOCKToolStripMenuItem
+        'RestartToolStripMenuItem1
         '
-        Me.FOCKToolStripMenuItem.Name = "FOCKToolStripMenuItem"
-        Me.FOCKToolStripMenuItem.Size = New System.Drawing.Size(121, 22)
-        Me.FOCKToolStripMenuItem.Text = "Restart"
+        Me.RestartToolStripMenuItem1.Name = "RestartToolStripMenuItem1"
+        Me.RestartToolStripMenuItem1.Size = New System.Drawing.Size(121, 22)
+        Me.RestartToolStripMenuItem1.Text = "Restart"
         '
         'Ball
         '
@@ -326,19 +326,19 @@ Partial Class Form1
         'MenuStrip1
         '
         Me.MenuStrip1.BackColor = System.Drawing.Color.Red
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FiToolStripMenuItem, Me.PlayersToolStripMenuItem, Me.AboutToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.OptionsToolStripMenuItem, Me.AboutToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(406, 24)
         Me.MenuStrip1.TabIndex = 8
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'FiToolStripMenuItem
+        'FileToolStripMenuItem
         '
-        Me.FiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RestartToolStripMenuItem, Me.ToolStripMenuItem3, Me.PlayToolStripMenuItem, Me.ToolStripMenuItem2, Me.ToolStripMenuItem1})
-        Me.FiToolStripMenuItem.Name = "FiToolStripMenuItem"
-        Me.FiToolStripMenuItem.Size = New System.Drawing.Size(35, 20)
-        Me.FiToolStripMenuItem.Text = "&File"
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RestartToolStripMenuItem, Me.SaveToolStripMenuItem, Me.PlayToolStripMenuItem, Me.ToolStripSeparator2, Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
+        Me.FileToolStripMenuItem.Size = New System.Drawing.Size(35, 20)
+        Me.FileToolStripMenuItem.Text = "&File"
         '
         'RestartToolStripMenuItem
         '
@@ -346,11 +346,11 @@ Partial Class Form1
         Me.RestartToolStripMenuItem.Size = New System.Drawing.Size(137, 22)
         Me.RestartToolStripMenuItem.Text = "Restart"
         '
-        'ToolStripMenuItem3
+        'SaveToolStripMenuItem
         '
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(137, 22)
-        Me.ToolStripMenuItem3.Text = "Save"
+        Me.SaveToolStripMenuItem.Name = "SaveToolStripMenuItem"
+        Me.SaveToolStripMenuItem.Size = New System.Drawing.Size(137, 22)
+        Me.SaveToolStripMenuItem.Text = "Save"
         '
         'PlayToolStripMenuItem
         '
@@ -375,32 +375,32 @@ Partial Class Form1
         Me.VSCPUToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
         Me.VSCPUToolStripMenuItem.Text = "VS CPU"
         '
-        'ToolStripMenuItem2
+        'ToolStripSeparator2
         '
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(134, 6)
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(134, 6)
         '
-        'ToolStripMenuItem1
+        'ExitToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Image = My.Resources.Resources.close
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(137, 22)
-        Me.ToolStripMenuItem1.Text = "&Exit"
+        Me.ExitToolStripMenuItem.Image = My.Resources.Resources.close
+        Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
+        Me.ExitToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
+        Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(137, 22)
+        Me.ExitToolStripMenuItem.Text = "&Exit"
+        '
+        'OptionsToolStripMenuItem
+        '
+        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PlayersToolStripMenuItem, Me.SetScoreToolStripMenuItem, Me.ToolStripSeparator1, Me.ColorsToolStripMenuItem})
+        Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
+        Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(56, 20)
+        Me.OptionsToolStripMenuItem.Text = "&Options"
         '
         'PlayersToolStripMenuItem
         '
-        Me.PlayersToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PToolStripMenuItem, Me.SetScoreToolStripMenuItem, Me.ToolStripSeparator1, Me.ColorsToolStripMenuItem})
+        Me.PlayersToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NamePlayersToolStripMenuItem1, Me.ControlsToolStripMenuItem1})
         Me.PlayersToolStripMenuItem.Name = "PlayersToolStripMenuItem"
-        Me.PlayersToolStripMenuItem.Size = New System.Drawing.Size(56, 20)
-        Me.PlayersToolStripMenuItem.Text = "&Options"
-        '
-        'PToolStripMenuItem
-        '
-        Me.PToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NamePlayersToolStripMenuItem1, Me.ControlsToolStripMenuItem1})
-        Me.PToolStripMenuItem.Name = "PToolStripMenuItem"
-        Me.PToolStripMenuItem.Size = New System.Drawing.Size(143, 22)
-        Me.PToolStripMenuItem.Text = "Players"
+        Me.PlayersToolStripMenuItem.Size = New System.Drawing.Size(143, 22)
+        Me.PlayersToolStripMenuItem.Text = "Players"
         '
         'NamePlayersToolStripMenuItem1
         '
@@ -567,16 +567,16 @@ Partial Class Form1
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents FiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PlayersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutPongToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PlayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VSPlayerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VSCPUToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NamePlayersToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ControlsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
@@ -595,7 +595,7 @@ Partial Class Form1
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Timer2 As System.Windows.Forms.Timer
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents FOCKToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RestartToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -129,7 +129,7 @@ Public Class Form1Tests
     Public Sub BothRestartItemsResetTheGame()
         Run(Sub()
                 Dim game = NewGame()
-                For Each restart In {game.RestartToolStripMenuItem, game.FOCKToolStripMenuItem}
+                For Each restart In {game.RestartToolStripMenuItem, game.RestartToolStripMenuItem1}
                     game.Button1.PerformClick()
                     game.lblP1Score.Text = "3"
                     game.lblP2Score.Text = "2"
@@ -156,7 +156,7 @@ Public Class Form1Tests
                 Tick(game.Timer1)
                 game.lblP2Score.Text = "3"
                 Tick(game.Timer2)
-                game.ToolStripMenuItem3.PerformClick()
+                game.SaveToolStripMenuItem.PerformClick()
                 Assert.Equal({"189", "142", "116", "116", "0", "3", "5", "1", "Player1", "Player2"}, IO.File.ReadAllLines(GameFile("Save.sav")))
             End Sub)
     End Sub
@@ -167,7 +167,7 @@ Public Class Form1Tests
                 IO.File.Delete(GameFile("HS.hsf"))
                 Dim game = NewGame()
                 game.lblP1Score.Text = "2"
-                game.ToolStripMenuItem1.PerformClick()
+                game.ExitToolStripMenuItem.PerformClick()
                 Dim line = IO.File.ReadAllLines(GameFile("HS.hsf")).Single()
                 Assert.Equal(" : Player1-2 VS Player2-0", line.Substring(line.IndexOf(" : ")))
                 Assert.True(DateTime.TryParse(line.Remove(line.IndexOf(" : ")), Nothing))

@@ -7,7 +7,7 @@ Public Class MenuTests
                 Dim game = NewGame()
                 Assert.True(game.Visible)
                 Assert.Equal("5", game.txtLimit.Text)
-                Assert.NotNull(game.ToolStripMenuItem1.Image)
+                Assert.NotNull(game.ExitToolStripMenuItem.Image)
             End Sub)
     End Sub
 
@@ -27,7 +27,7 @@ Public Class MenuTests
                 game.Pad2.Top = 30
                 game.lblP1Score.Text = "1"
                 game.GroupBox5.Text = "Bob"
-                game.ToolStripMenuItem3.PerformClick()
+                game.SaveToolStripMenuItem.PerformClick()
             End Sub)
         Run(Sub()
                 MyProject.Forms.Form2.Show()
