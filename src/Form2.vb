@@ -49,6 +49,6 @@ Public Class Form2
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         Dim title As String = "Yeah, right"
-        Dim msgView = MsgBox("They've played Pong :)", MsgBoxStyle.Information, title)
+        MsgBox("They've played Pong :)", MsgBoxStyle.Information, title)
     End Sub
 End Class
